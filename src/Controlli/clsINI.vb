@@ -1,0 +1,67 @@
+Namespace Global.Controlli
+
+    ''' <summary>
+    ''' Reads and writes keys of an ini file ([section] lines, then key=value lines) in managed
+    ''' code. Section and key names are compared without regard to case.
+    ''' </summary>
+    Public Module clsINI
+
+        ''' <summary>
+        ''' Returns the value of key in section, or def when the file, the section or the key is
+        ''' missing.
+        ''' </summary>
+        Public Function INI_LEGGI(ByVal file As String, ByVal section As String, ByVal key As String, ByVal def As String) As String
+            If Not IO.File.Exists(file) Then Return def
+            Dim inSection As Boolean = False
+            For Each riga As String In IO.File.ReadAllLines(file)
+                Dim r As String = riga.Trim()
+                If r.StartsWith("[") AndAlso r.EndsWith("]") Then
+                    inSection = String.Equals(r.Substring(1, r.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
+                ElseIf inSection AndAlso r.Contains("=") AndAlso String.Equals(r.Substring(0, r.IndexOf("=")).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
+                    Return r.Substring(r.IndexOf("=") + 1).Trim()
+                End If
+            Next
+            Return def
+        End Function
+
+        ''' <summary>
+        ''' Writes key=value in section, replacing the key if it is there and keeping every other
+        ''' line. The file, its folder and the section are created when missing.
+        ''' </summary>
+        Public Sub INI_SCRIVI(ByVal file As String, ByVal section As String, ByVal key As String, ByVal value As String)
+            Dim cartella As String = IO.Path.GetDirectoryName(IO.Path.GetFullPath(file))
+            If Not IO.Directory.Exists(cartella) Then IO.Directory.CreateDirectory(cartella)
+            Dim righe As New List(Of String)
+            If IO.File.Exists(file) Then righe.AddRange(IO.File.ReadAllLines(file))
+
+            Dim nuova As String = key & "=" & value
+            Dim inSection As Boolean = False
+            ' Index after the last line of the section, where a new key goes.
+            Dim fineSezione As Integer = -1
+            For i As Integer = 0 To righe.Count - 1
+                Dim r As String = righe(i).Trim()
+                If r.StartsWith("[") AndAlso r.EndsWith("]") Then
+                    inSection = String.Equals(r.Substring(1, r.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
+                    If inSection Then fineSezione = i + 1
+                ElseIf inSection Then
+                    If r.Contains("=") AndAlso String.Equals(r.Substring(0, r.IndexOf("=")).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
+                        righe(i) = nuova
+                        IO.File.WriteAllLines(file, righe)
+                        Return
+                    End If
+                    If r <> "" Then fineSezione = i + 1
+                End If
+            Next
+
+            If fineSezione < 0 Then
+                righe.Add("[" & section & "]")
+                righe.Add(nuova)
+            Else
+                righe.Insert(fineSezione, nuova)
+            End If
+            IO.File.WriteAllLines(file, righe)
+        End Sub
+
+    End Module
+
+End Namespace
