@@ -2,7 +2,7 @@ Namespace Global.Controlli
 
     ''' <summary>
     ''' Lets the user choose one of the languages the program ships: English, which the program
-    ''' itself carries, and each culture with a satellite resource folder next to the executable.
+    ''' itself carries, and each culture with a satellite resource folder next to the program.
     ''' The current one starts selected; after OK, cult holds the chosen culture name.
     ''' </summary>
     Public Class frmSelezioneLinguaggio
@@ -13,8 +13,9 @@ Namespace Global.Controlli
         Public Sub New(ByVal cult As String)
             InitializeComponent()
             Me.cult = cult
-            Dim exeDir As String = IO.Path.GetDirectoryName(Application.ExecutablePath)
-            Dim satellite As String = IO.Path.GetFileNameWithoutExtension(Application.ExecutablePath) & ".resources.dll"
+            Dim programma As Reflection.Assembly = GetType(frmSelezioneLinguaggio).Assembly
+            Dim exeDir As String = IO.Path.GetDirectoryName(programma.Location)
+            Dim satellite As String = programma.GetName().Name & ".resources.dll"
             culture.Add("en")
             For Each cartella As String In IO.Directory.GetDirectories(exeDir)
                 If IO.File.Exists(IO.Path.Combine(cartella, satellite)) Then culture.Add(IO.Path.GetFileName(cartella))
