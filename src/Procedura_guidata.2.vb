@@ -331,7 +331,7 @@ Partial Public Class Procedura_guidata
                 'test connessione
                 If checkConnected(coms(i), 2400, 0, 1) = True Then
                     txtStato.Text = My.Resources.StNonConnesso
-                    Return False
+                    Return True
                 End If
             Next
         End If

@@ -54,8 +54,8 @@ Partial Public Class Procedura_guidata
 
             ' The address sits in the high byte of register 11 and the baud index in the high byte
             ' of register 12. The low bytes carry parity and delay.
-            NumericUpDownModbusNewAddr2.Value = reg(0) / &H100
-            ComboBoxNewBaud.SelectedIndex = reg(1) / &H100
+            NumericUpDownModbusNewAddr2.Value = reg(0) \ &H100
+            ComboBoxNewBaud.SelectedIndex = reg(1) \ &H100
 
             'parita
             If reg(0) And &H3 Then
@@ -437,8 +437,6 @@ Partial Public Class Procedura_guidata
                 btnIndietro.Enabled = False
                 nuovaTab()
             End If
-
-            If mCom.Serial_isOpen() Then mCom.Serial_Close()
 
             Dim reg As Int32() = New Int32() {}
 

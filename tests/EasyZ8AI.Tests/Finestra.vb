@@ -9,6 +9,8 @@ Public Class Finestra
     ''' <summary>Texts of the message dialogs answered so far, in order.</summary>
     Public ReadOnly Messaggi As New List(Of String)
     Private risposte As New Queue(Of Boolean)
+    ''' <summary>Paths for the next file dialogs, in order; Nothing cancels one.</summary>
+    Public ReadOnly File As New Queue(Of String)
     Private WithEvents risponditore As New Timer With {.Interval = 50}
 
     Public Sub New()
@@ -27,14 +29,34 @@ Public Class Finestra
 
     Private Sub risponditore_Tick(sender As Object, e As EventArgs) Handles risponditore.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Visible Then Continue For
             Dim msg = TryCast(f, Controlli.frmVisualizzaMessaggio)
-            If msg IsNot Nothing AndAlso msg.Visible Then
+            If msg IsNot Nothing Then
                 Messaggi.Add(msg.txtMessaggio.Text)
                 Dim ok As Boolean = If(risposte.Count > 0, risposte.Dequeue(), True)
                 If ok Then msg.btnOK.PerformClick() Else msg.btnCancel.PerformClick()
+            ElseIf f.GetType().Name = "DialogForm" Then
+                ' Mono's file dialog: the file name goes in its editable combo, then Open or Save.
+                Dim ctl = Tutti(f)
+                Dim nome = If(File.Count > 0, File.Dequeue(), Nothing)
+                If nome Is Nothing Then
+                    ctl.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
+                Else
+                    ctl.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = nome
+                    ctl.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                End If
             End If
         Next
     End Sub
+
+    Private Shared Function Tutti(c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each figlio As Control In c.Controls
+            l.Add(figlio)
+            l.AddRange(Tutti(figlio))
+        Next
+        Return l
+    End Function
 
     ''' <summary>The page the wizard shows.</summary>
     Public ReadOnly Property Pagina As TabPage
@@ -52,6 +74,15 @@ Public Class Finestra
         End While
         Return cond()
     End Function
+
+    ''' <summary>Manual connection (pages 0, 1, 11) to the stand-in at address addr.</summary>
+    Public Sub Connetti(Optional addr As Integer = 1)
+        Form.btnAvanti.PerformClick()
+        Form.btnRicercaMan.PerformClick()
+        Form.cmbModbusCom.SelectedItem = Modulo.Porta
+        Form.numModbusAddr.Value = addr
+        Form.btnAvanti.PerformClick()
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Rispondi(True)
