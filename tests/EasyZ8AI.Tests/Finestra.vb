@@ -9,8 +9,12 @@ Public Class Finestra
     ''' <summary>Texts of the message dialogs answered so far, in order.</summary>
     Public ReadOnly Messaggi As New List(Of String)
     Private risposte As New Queue(Of Boolean)
-    ''' <summary>Paths for the next file dialogs, in order; Nothing cancels one.</summary>
+    ''' <summary>Paths for the next file dialogs, or the top folder to pick in a folder dialog (e.g. "Personal"), in order; Nothing cancels one.</summary>
     Public ReadOnly File As New Queue(Of String)
+    ''' <summary>Languages to choose in the next language dialogs, as listed; Nothing cancels one.</summary>
+    Public ReadOnly Lingua As New Queue(Of String)
+    ''' <summary>What each language dialog listed.</summary>
+    Public ReadOnly Elenchi As New List(Of List(Of String))
     Private WithEvents risponditore As New Timer With {.Interval = 50}
 
     Public Sub New()
@@ -35,15 +39,30 @@ Public Class Finestra
                 Messaggi.Add(msg.txtMessaggio.Text)
                 Dim ok As Boolean = If(risposte.Count > 0, risposte.Dequeue(), True)
                 If ok Then msg.btnOK.PerformClick() Else msg.btnCancel.PerformClick()
+            ElseIf TypeOf f Is Controlli.frmSelezioneLinguaggio Then
+                Dim lingue = CType(f, Controlli.frmSelezioneLinguaggio)
+                Elenchi.Add(lingue.lstLingue.Items.Cast(Of String).ToList())
+                Dim scelta = If(Lingua.Count > 0, Lingua.Dequeue(), Nothing)
+                If scelta Is Nothing Then
+                    lingue.btnCancel.PerformClick()
+                Else
+                    lingue.lstLingue.SelectedItem = scelta
+                    lingue.btnOK.PerformClick()
+                End If
             ElseIf f.GetType().Name = "DialogForm" Then
-                ' Mono's file dialog: the file name goes in its editable combo, then Open or Save.
+                ' Mono's file and folder dialogs: a file name goes in the editable combo, a folder
+                ' is picked in the tree, then Open, Save or OK; Nothing cancels.
                 Dim ctl = Tutti(f)
                 Dim nome = If(File.Count > 0, File.Dequeue(), Nothing)
                 If nome Is Nothing Then
                     ctl.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
                 Else
-                    ctl.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = nome
-                    ctl.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                    Dim combo = ctl.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
+                    If combo IsNot Nothing Then combo.Text = nome
+                    For Each albero In ctl.OfType(Of TreeView)
+                        albero.SelectedNode = albero.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = nome)
+                    Next
+                    ctl.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save" OrElse b.Text = "OK").PerformClick()
                 End If
             End If
         Next
