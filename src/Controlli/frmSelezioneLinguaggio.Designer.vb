@@ -51,7 +51,7 @@ Namespace Global.Controlli
             Me.MinimizeBox = False
             Me.Name = "frmSelezioneLinguaggio"
             Me.ShowInTaskbar = False
-            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
             Me.Text = "Language"
             Me.ResumeLayout(False)
         End Sub
