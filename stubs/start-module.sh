@@ -12,6 +12,6 @@ exe="$here/ModuleStandIn/bin/Debug/net48/ModuleStandIn.exe"
 [ -f "$exe" ] || dotnet build "$here/ModuleStandIn/ModuleStandIn.vbproj" -nologo -v q >&2
 socat "pty,link=$near,raw,echo=0" "pty,link=$far,raw,echo=0" &
 socat_pid=$!
-trap 'kill $socat_pid 2>/dev/null; wait $socat_pid 2>/dev/null' EXIT
+trap 'rc=$?; kill $socat_pid 2>/dev/null; wait $socat_pid 2>/dev/null; exit $rc' EXIT
 for _ in $(seq 100); do [ -e "$far" ] && [ -e "$near" ] && break; sleep 0.05; done
 MONO_CONFIG="$here/mono-serial.config" mono "$exe" --port "$far" "$@"

@@ -12,7 +12,8 @@
 '   --addr N       the module's Modbus address (default 1)
 '   --set R=V      register R starts with value V (repeatable): readings 2-9, overflow bits in 1,
 '                  the configuration blocks from 11, register 63, firmware release in 61, ...
-' It stops when its standard input ends (Ctrl-D, or the pipe of the program that started it).
+' It stops when its standard input ends (Ctrl-D, or the pipe of the program that started it), so
+' run it in the foreground of a terminal, or with a pipe held open.
 Imports System.IO.Ports
 
 Module Program
@@ -49,6 +50,7 @@ Module Program
                                                  Dim b(255) As Byte
                                                  While ingresso.Read(b, 0, b.Length) > 0
                                                  End While
+                                                 ' Closing the port ends the read below, which Mono's exit would wait for.
                                                  sp.Close()
                                                  Environment.Exit(0)
                                              End Sub)
@@ -56,7 +58,7 @@ Module Program
             fine.Start()
             ' A frame ends with a pause on the line, as in Modbus RTU.
             Dim frame As New List(Of Byte)
-            While True
+            While sp.IsOpen
                 Try
                     frame.Add(CByte(sp.ReadByte()))
                 Catch ex As TimeoutException
@@ -65,6 +67,7 @@ Module Program
                         If risposta IsNot Nothing Then sp.Write(risposta, 0, risposta.Length)
                         frame.Clear()
                     End If
+                Catch ex As Exception When Not sp.IsOpen
                 End Try
             End While
         End Using
