@@ -15,9 +15,9 @@ Namespace Global.Controlli
             Dim inSection As Boolean = False
             For Each riga As String In IO.File.ReadAllLines(file)
                 Dim r As String = riga.Trim()
-                If r.StartsWith("[") AndAlso r.EndsWith("]") Then
-                    inSection = String.Equals(r.Substring(1, r.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
-                ElseIf inSection AndAlso r.Contains("=") AndAlso String.Equals(r.Substring(0, r.IndexOf("=")).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
+                If NomeSezione(r) IsNot Nothing Then
+                    inSection = String.Equals(NomeSezione(r), section, StringComparison.OrdinalIgnoreCase)
+                ElseIf inSection AndAlso HaChiave(r, key) Then
                     Return r.Substring(r.IndexOf("=") + 1).Trim()
                 End If
             Next
@@ -40,11 +40,11 @@ Namespace Global.Controlli
             Dim fineSezione As Integer = -1
             For i As Integer = 0 To righe.Count - 1
                 Dim r As String = righe(i).Trim()
-                If r.StartsWith("[") AndAlso r.EndsWith("]") Then
-                    inSection = String.Equals(r.Substring(1, r.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
+                If NomeSezione(r) IsNot Nothing Then
+                    inSection = String.Equals(NomeSezione(r), section, StringComparison.OrdinalIgnoreCase)
                     If inSection Then fineSezione = i + 1
                 ElseIf inSection Then
-                    If r.Contains("=") AndAlso String.Equals(r.Substring(0, r.IndexOf("=")).Trim(), key, StringComparison.OrdinalIgnoreCase) Then
+                    If HaChiave(r, key) Then
                         righe(i) = nuova
                         IO.File.WriteAllLines(file, righe)
                         Return
@@ -61,6 +61,17 @@ Namespace Global.Controlli
             End If
             IO.File.WriteAllLines(file, righe)
         End Sub
+
+        ''' <summary>The section name of a trimmed "[name]" line, or Nothing for any other line.</summary>
+        Private Function NomeSezione(ByVal r As String) As String
+            If r.StartsWith("[") AndAlso r.EndsWith("]") Then Return r.Substring(1, r.Length - 2).Trim()
+            Return Nothing
+        End Function
+
+        ''' <summary>True when the trimmed line r is "key=..." (any case).</summary>
+        Private Function HaChiave(ByVal r As String, ByVal key As String) As Boolean
+            Return r.Contains("=") AndAlso String.Equals(r.Substring(0, r.IndexOf("=")).Trim(), key, StringComparison.OrdinalIgnoreCase)
+        End Function
 
     End Module
 

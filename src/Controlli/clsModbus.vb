@@ -71,10 +71,11 @@ Namespace Global.Controlli
             Dim crc As Integer = CRC16(richiesta.ToArray(), richiesta.Count)
             richiesta.Add(Lo(crc))
             richiesta.Add(Hi(crc))
+            Dim frame() As Byte = richiesta.ToArray()
 
             For tentativo As Integer = 1 To Math.Max(1, nRetry)
                 porta.DiscardInBuffer()
-                porta.Write(richiesta.ToArray(), 0, richiesta.Count)
+                porta.Write(frame, 0, frame.Length)
 
                 Dim buf(lunghezza - 1) As Byte
                 Dim letti As Integer = 0

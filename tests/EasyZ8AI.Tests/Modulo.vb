@@ -21,13 +21,13 @@ Public Class Modulo
     End Sub
 
     ''' <summary>Registers start..start+count-1 as the stand-in holds them.</summary>
-    Public Function Registri(start As Integer, count As Integer, Optional addr As Integer = 1) As Integer()
+    Public Function Registri(start As Integer, count As Integer) As Integer()
         Dim com As New Controlli.clsSeriale()
         com.Serial_Open(Porta, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
         Try
             Dim rtu As New Controlli.clsModbus()
             rtu.Modbus_setSerial(com)
-            rtu.Address = addr
+            rtu.Address = 1
             Return rtu.Read_Holding_Registers(start, count)
         Finally
             com.Serial_Close()
