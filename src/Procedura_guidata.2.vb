@@ -445,7 +445,7 @@ Partial Public Class Procedura_guidata
             ' Register 0 carries the model in its upper byte. A value of 3584 (0x0E00) divided by
             ' 256 gives 14. On success the port is left open; any other reply, or an exception,
             ' closes it.
-            If inval.Length = 1 AndAlso CInt(inval(0) / 256) = 14 Then 'se il modello è 14
+            If inval.Length = 1 AndAlso inval(0) \ 256 = 14 Then 'se il modello è 14
                 'lascio la seriale aperta
                 Return True
             Else

@@ -7,7 +7,8 @@ Public Class ModuleTests
 
     <Fact>
     Public Sub ManualConnectionChecksModelAndFirmware()
-        Using m As New Modulo(), w As New Finestra()
+        ' Model 14 in the high byte of register 0, with a low byte of 255 (0x0EFF).
+        Using m As New Modulo("--set", "0=3839"), w As New Finestra()
             w.Connetti()
             Assert.Same(w.Form.TabPage27, w.Pagina)
             Assert.StartsWith(EasyZ8AI.My.Resources.ConnessoaZ & " : " & Modulo.Porta, w.Messaggi.Single())
@@ -15,15 +16,18 @@ Public Class ModuleTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ManualConnectionRefusesWrongAddressAndOldFirmware()
-        Using m As New Modulo("--set", "61=751"), w As New Finestra()
+    <Theory>
+    <InlineData("61=751", "FwError")>
+    <InlineData("0=3456", "NonConnessoaZ")>
+    Public Sub ManualConnectionRefusesWrongAddressWrongModelAndOldFirmware(registro As String, messaggio As String)
+        ' 3456 is 0x0D80: model 13 in the high byte.
+        Using m As New Modulo("--set", registro), w As New Finestra()
             w.Connetti(2)
             Assert.Same(w.Form.TabPage1, w.Pagina)
             w.Form.numModbusAddr.Value = 1
             w.Form.btnAvanti.PerformClick()
             Assert.Same(w.Form.TabPage1, w.Pagina)
-            Assert.Equal({EasyZ8AI.My.Resources.NonConnessoaZ, EasyZ8AI.My.Resources.FwError}, w.Messaggi)
+            Assert.Equal({EasyZ8AI.My.Resources.NonConnessoaZ, EasyZ8AI.My.Resources.ResourceManager.GetString(messaggio)}, w.Messaggi)
             Assert.Equal(EasyZ8AI.My.Resources.StNonConnesso, w.Form.txtStato.Text)
         End Using
     End Sub
