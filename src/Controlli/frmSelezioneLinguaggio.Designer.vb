@@ -35,7 +35,7 @@ Namespace Global.Controlli
             Me.btnCancel.Location = New System.Drawing.Point(163, 118)
             Me.btnCancel.Name = "btnCancel"
             Me.btnCancel.Size = New System.Drawing.Size(85, 28)
-            Me.btnCancel.Text = "Cancel"
+            Me.btnCancel.Text = Global.EasyZ8AI.My.Resources.Annulla
             '
             'frmSelezioneLinguaggio
             '
@@ -52,7 +52,7 @@ Namespace Global.Controlli
             Me.Name = "frmSelezioneLinguaggio"
             Me.ShowInTaskbar = False
             Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-            Me.Text = "Language"
+            Me.Text = Global.EasyZ8AI.My.Resources.Lingua
             Me.ResumeLayout(False)
         End Sub
 

@@ -41,7 +41,7 @@ Namespace Global.Controlli
             Me.btnCancel.Location = New System.Drawing.Point(303, 132)
             Me.btnCancel.Name = "btnCancel"
             Me.btnCancel.Size = New System.Drawing.Size(85, 28)
-            Me.btnCancel.Text = "Cancel"
+            Me.btnCancel.Text = Global.EasyZ8AI.My.Resources.Annulla
             '
             'frmVisualizzaMessaggio
             '

@@ -181,6 +181,18 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property Annulla() As String
+            Get
+                Return ResourceManager.GetString("Annulla", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Lingua() As String
+            Get
+                Return ResourceManager.GetString("Lingua", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property Sfondo_Easy_New2() As Global.System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Sfondo_Easy_New2", resourceCulture), Global.System.Drawing.Bitmap)

@@ -154,6 +154,7 @@ Public Class ConfigTests
                 Assert.Equal({EasyZ8AI.My.Resources.avvertimentoRestart}, w.Messaggi)
                 Using w2 As New Finestra()
                     Assert.Equal("Non connesso", w2.Form.txtStato.Text)
+                    Assert.Equal({"Benvenuti nella procedura guidata di EasyZ8AI", "&Lingua", "Nessuna"}, {w2.Form.Label123.Text, w2.Form.LinguaToolStripMenuItem1.Text, w2.Form.cmbModbusParity.Items(0)})
                 End Using
             Finally
                 INI_SCRIVI(w.Form.inifile, "GENERAL", "LANGUAGE", "en")
