@@ -40,15 +40,6 @@ Partial Public Class Procedura_guidata
             ' Types and speeds are loaded before this call, and all scale values are assigned
             ' after it. A scale value outside a control's Minimum..Maximum at that point throws.
             ImpostaLimitiInizioFineScala()
-            nudInizioScala1.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale1, ""))
-            nudInizioScala2.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale2, ""))
-            nudInizioScala3.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale3, ""))
-            nudInizioScala4.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale4, ""))
-            nudInizioScala5.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale5, ""))
-            nudInizioScala6.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale6, ""))
-            nudInizioScala7.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale7, ""))
-            nudInizioScala8.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale8, ""))
-
             nudFineScala1.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyFScale1, ""))
             nudFineScala2.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyFScale2, ""))
             nudFineScala3.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyFScale3, ""))
@@ -57,6 +48,15 @@ Partial Public Class Procedura_guidata
             nudFineScala6.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyFScale6, ""))
             nudFineScala7.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyFScale7, ""))
             nudFineScala8.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyFScale8, ""))
+
+            nudInizioScala1.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale1, ""))
+            nudInizioScala2.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale2, ""))
+            nudInizioScala3.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale3, ""))
+            nudInizioScala4.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale4, ""))
+            nudInizioScala5.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale5, ""))
+            nudInizioScala6.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale6, ""))
+            nudInizioScala7.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale7, ""))
+            nudInizioScala8.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIScale8, ""))
 
             nudInizioScalaIngresso1.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIST1, ""))
             nudInizioScalaIngresso2.Value = CDec(clsINI.INI_LEGGI(ini, sezMain, KeyIST2, ""))

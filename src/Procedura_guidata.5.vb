@@ -106,8 +106,8 @@ Partial Public Class Procedura_guidata
             End If
             ' Words 0-3 of the block are output scale start/end and input scale start/end. A value
             ' outside a NumericUpDown's Minimum/Maximum throws and ends up in the Catch.
-            nudInizioScala1.Value = getint(reg(0))
             nudFineScala1.Value = getint(reg(1))
+            nudInizioScala1.Value = getint(reg(0))
             nudInizioScalaIngresso1.Value = getint(reg(2))
             nudFineScalaIngresso1.Value = getint(reg(3))
 

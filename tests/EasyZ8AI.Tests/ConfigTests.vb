@@ -39,6 +39,7 @@ Public Class ConfigTests
         Dim file = Temp("saved.z8ai")
         Using w As New Finestra()
             Nuova(w)
+            w.Form.nudInizioScala1.Value = 7000
             w.Form.ComboBoxIN2Type.SelectedIndex = 1
             w.Form.nudInizioScala2.Value = -1500
             w.Form.ComboBox_Speed5.SelectedIndex = 3
@@ -61,6 +62,8 @@ Public Class ConfigTests
             w.Form.ButtonTornaMenuCfg.PerformClick()
             w.Form.btnNuovaCfg.PerformClick()
             Assert.Equal(0, w.Form.ComboBoxIN2Type.SelectedIndex)
+            ' Input 1 now ends below the start that the file holds.
+            w.Form.nudFineScala1.Value = 5000
             w.Form.ButtonTornaMenuCfg.PerformClick()
             w.Form.btnModCfg.PerformClick()
             w.File.Enqueue(file)
@@ -68,7 +71,7 @@ Public Class ConfigTests
             Assert.Same(w.Form.TabPage29, w.Pagina)
             Assert.Equal({1, 3, 2, 1, 2, 6}, {w.Form.ComboBoxIN2Type.SelectedIndex, w.Form.ComboBox_Speed5.SelectedIndex, w.Form.ComboBoxIN8Type.SelectedIndex,
                                               w.Form.cmbMBon.SelectedIndex, w.Form.ComboBoxNewParity.SelectedIndex, w.Form.ComboBoxNewBaud.SelectedIndex})
-            Assert.Equal({-1500D, 25000D, 42D, 15D}, {w.Form.nudInizioScala2.Value, w.Form.nudFineScalaIngresso7.Value, w.Form.NumericUpDownModbusNewAddr2.Value, w.Form.NumericUpDownDelay.Value})
+            Assert.Equal({7000D, -1500D, 25000D, 42D, 15D}, {w.Form.nudInizioScala1.Value, w.Form.nudInizioScala2.Value, w.Form.nudFineScalaIngresso7.Value, w.Form.NumericUpDownModbusNewAddr2.Value, w.Form.NumericUpDownDelay.Value})
         End Using
     End Sub
 

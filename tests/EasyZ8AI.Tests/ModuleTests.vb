@@ -106,10 +106,13 @@ Public Class ModuleTests
     <Fact>
     Public Sub LoadFromTheModuleFillsInputsAndModbusSettings()
         ' Address 5, parity Even (2), baud index 3, delay 200; input 1: current, speed 2, scales
-        ' -500 (65036), 20000, 4000, 20000; input 8 disabled, speed 3; register 63 = 0.
-        Using m As New Modulo("--set", "11=1282", "--set", "12=968", "--set", "13=65036", "--set", "14=20000", "--set", "15=4000", "--set", "16=20000", "--set", "18=137",
+        ' 9500, 20000, -500 (65036), 20000; input 8 disabled, speed 3; register 63 = 0.
+        Using m As New Modulo("--set", "11=1282", "--set", "12=968", "--set", "13=9500", "--set", "14=20000", "--set", "15=65036", "--set", "16=20000", "--set", "18=137",
                               "--set", "60=12", "--set", "63=0"), w As New Finestra()
             w.Connetti()
+            ' The form shows input 1 as current, ending below the start that the module holds.
+            w.Form.ComboBoxIN1Type.SelectedIndex = 1
+            w.Form.nudFineScala1.Value = 9000
             w.Form.btnModCfg.PerformClick()
             w.Form.btnLoadStrum.PerformClick()
             Assert.Same(w.Form.TabPage29, w.Pagina)
@@ -120,7 +123,7 @@ Public Class ModuleTests
             Assert.Equal(200D, w.Form.NumericUpDownDelay.Value)
             Assert.Equal(1, w.Form.ComboBoxIN1Type.SelectedIndex)
             Assert.Equal(2, w.Form.ComboBox_Speed1.SelectedIndex)
-            Assert.Equal({-500D, 20000D, 4000D, 20000D}, {w.Form.nudInizioScala1.Value, w.Form.nudFineScala1.Value, w.Form.nudInizioScalaIngresso1.Value, w.Form.nudFineScalaIngresso1.Value})
+            Assert.Equal({9500D, 20000D, -500D, 20000D}, {w.Form.nudInizioScala1.Value, w.Form.nudFineScala1.Value, w.Form.nudInizioScalaIngresso1.Value, w.Form.nudFineScalaIngresso1.Value})
             Assert.Equal(2, w.Form.ComboBoxIN8Type.SelectedIndex)
             Assert.Equal(3, w.Form.ComboBox_Speed8.SelectedIndex)
             Assert.Equal(1, w.Form.cmbMBon.SelectedIndex)
