@@ -330,7 +330,7 @@ Partial Public Class Procedura_guidata
             For i As Integer = 0 To coms.Length - 1
                 'test connessione
                 If checkConnected(coms(i), 2400, 0, 1) = True Then
-                    txtStato.Text = My.Resources.StNonConnesso
+                    txtStato.Text = My.Resources.StConnesso
                     Return True
                 End If
             Next

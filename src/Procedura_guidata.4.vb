@@ -380,7 +380,10 @@ Partial Public Class Procedura_guidata
             writeData(0) = Int32_To_UnsignedShort(CInt(nudFineScala1.Value))
             pBar1.Value = 90
             ' Sent only after all eight zone blocks and the address block have returned a reply.
-            mRtu.Write_Single_Register(1, 256)
+            If mRtu.Write_Single_Register(1, 256).Length = 0 Then
+                sendModbusError(Nothing, sh)
+                Return False
+            End If
 
             pBar1.Value = 100
             ' The port is closed on success here, and on every failure path inside

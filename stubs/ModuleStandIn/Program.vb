@@ -12,6 +12,8 @@
 '   --addr N       the module's Modbus address (default 1)
 '   --set R=V      register R starts with value V (repeatable): readings 2-9, overflow bits in 1,
 '                  the configuration blocks from 11, register 63, firmware release in 61, ...
+'   --mute R       a write to register R gets no answer and changes nothing, as when the module
+'                  drops off the line just before that write
 ' It stops when its standard input ends (Ctrl-D, or the pipe of the program that started it), so
 ' run it in the foreground of a terminal, or with a pipe held open.
 Imports System.IO.Ports
@@ -20,6 +22,7 @@ Module Program
 
     Private ReadOnly registri(63) As Integer
     Private indirizzo As Integer = 1
+    Private muto As Integer = -1
 
     Function Main(ByVal args() As String) As Integer
         Dim porta As String = "/tmp/z8ai-module"
@@ -32,6 +35,7 @@ Module Program
             Select Case args(i)
                 Case "--port" : porta = args(i + 1)
                 Case "--addr" : indirizzo = CInt(args(i + 1))
+                Case "--mute" : muto = CInt(args(i + 1))
                 Case "--set"
                     Dim rv() As String = args(i + 1).Split("="c)
                     registri(CInt(rv(0))) = CInt(rv(1)) And &HFFFF
@@ -79,6 +83,7 @@ Module Program
         If req.Length < 4 OrElse req(0) <> indirizzo OrElse Crc(req, req.Length - 2) <> req(req.Length - 2) + 256 * req(req.Length - 1) Then Return Nothing
         Dim fn As Byte = req(1)
         Dim w As Func(Of Integer, Integer) = Function(k) req(k) * 256 + req(k + 1)
+        If (fn = 6 OrElse fn = 16) AndAlso w(2) = muto Then Return Nothing
         Dim risposta As New List(Of Byte) From {req(0), fn}
         If fn = 3 AndAlso req.Length = 8 AndAlso w(4) >= 1 AndAlso w(2) + w(4) <= 64 Then
             risposta.Add(CByte(2 * w(4)))

@@ -44,6 +44,7 @@ Public Class ConfigTests
             w.Form.nudInizioScala2.Value = -1500
             w.Form.ComboBox_Speed5.SelectedIndex = 3
             w.Form.nudFineScalaIngresso7.Value = 25000
+            w.Form.nudInizioScalaIngresso1.Value = 4.5D
             w.Form.ComboBoxIN8Type.SelectedIndex = 2
             w.Form.cmbMBon.SelectedIndex = 1
             w.Form.NumericUpDownModbusNewAddr2.Value = 42
@@ -55,7 +56,11 @@ Public Class ConfigTests
             Next
             Assert.Same(w.Form.TabPage26, w.Pagina)
             w.File.Enqueue(file)
+            ' Saved where the decimal separator is a comma, loaded back where it is a dot.
+            Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
             w.Form.btnSaveCfgFile.PerformClick()
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
             Assert.Empty(w.Messaggi)
 
             ' Back to the defaults, then load the file.
@@ -71,7 +76,8 @@ Public Class ConfigTests
             Assert.Same(w.Form.TabPage29, w.Pagina)
             Assert.Equal({1, 3, 2, 1, 2, 6}, {w.Form.ComboBoxIN2Type.SelectedIndex, w.Form.ComboBox_Speed5.SelectedIndex, w.Form.ComboBoxIN8Type.SelectedIndex,
                                               w.Form.cmbMBon.SelectedIndex, w.Form.ComboBoxNewParity.SelectedIndex, w.Form.ComboBoxNewBaud.SelectedIndex})
-            Assert.Equal({7000D, -1500D, 25000D, 42D, 15D}, {w.Form.nudInizioScala1.Value, w.Form.nudInizioScala2.Value, w.Form.nudFineScalaIngresso7.Value, w.Form.NumericUpDownModbusNewAddr2.Value, w.Form.NumericUpDownDelay.Value})
+            Assert.Equal({7000D, -1500D, 25000D, 4.5D, 42D, 15D}, {w.Form.nudInizioScala1.Value, w.Form.nudInizioScala2.Value, w.Form.nudFineScalaIngresso7.Value, w.Form.nudInizioScalaIngresso1.Value,
+                                                     w.Form.NumericUpDownModbusNewAddr2.Value, w.Form.NumericUpDownDelay.Value})
         End Using
     End Sub
 

@@ -166,6 +166,18 @@ Public Class ModuleTests
     End Sub
 
     <Fact>
+    Public Sub SendReportsAnErrorWhenTheModuleDoesNotAnswerTheLastWrite()
+        ' Every block is taken, but the write to register 1 that follows them gets no answer.
+        Using m As New Modulo("--mute", "1"), w As New Finestra()
+            w.Connetti()
+            w.Form.btnModCfg.PerformClick()
+            w.Form.btnLoadStrum.PerformClick()
+            w.Form.btnSendStrum.PerformClick()
+            Assert.Equal(EasyZ8AI.My.Resources.SendErr, w.Messaggi.Last())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SendToSeveralModulesWritesTheChosenAddress()
         Using m As New Modulo(), w As New Finestra()
             w.Connetti()
@@ -191,6 +203,7 @@ Public Class ModuleTests
             Assert.Same(w.Form.TabPage29, w.Pagina)
             w.Form.btnSendStrum.PerformClick()
             Assert.Equal(EasyZ8AI.My.Resources.SendOk, w.Messaggi.Last())
+            Assert.Equal(EasyZ8AI.My.Resources.StConnesso, w.Form.txtStato.Text)
         End Using
     End Sub
 End Class
