@@ -145,7 +145,7 @@ Partial Public Class Procedura_guidata
             nudInizioScala4.Minimum = -20000
             nudFineScala4.Maximum = 20000
             nudFineScala4.Minimum = -20000
-        ElseIf ComboBoxIN4Type.SelectedIndex = 2 Then
+        Else
             GroupBoxIngresso4.Enabled = False
             tbUnitaMisuraIn4.Text = ""
             tbUnitaMisuraFi4.Text = ""
@@ -257,7 +257,7 @@ Partial Public Class Procedura_guidata
             nudInizioScala8.Minimum = -20000
             nudFineScala8.Maximum = 20000
             nudFineScala8.Minimum = -20000
-        ElseIf ComboBoxIN8Type.SelectedIndex = 2 Then
+        Else
             GroupBoxIngresso8.Enabled = False
             tbUnitaMisuraIn8.Text = ""
             tbUnitaMisuraFi8.Text = ""

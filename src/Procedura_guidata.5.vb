@@ -436,6 +436,7 @@ Partial Public Class Procedura_guidata
                 btnAvanti.Enabled = False
                 btnIndietro.Enabled = False
                 nuovaTab()
+                Return
             End If
 
             Dim reg As Int32() = New Int32() {}

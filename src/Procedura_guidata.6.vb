@@ -171,11 +171,12 @@ Partial Public Class Procedura_guidata
     Private Sub checkVersione()
         Dim ver As Version = Nothing
         Dim url As String = ""
+        Dim reader As System.Xml.XmlTextReader = Nothing
         Try
             Dim fileName As String = clsINI.INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
             ' The path read from the INI can be a local file or a URL. An empty or unreachable
             ' one throws and ends in the update error message.
-            Dim reader As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(fileName)
+            reader = New System.Xml.XmlTextReader(fileName)
             reader.DtdProcessing = DtdProcessing.Ignore
             reader.MoveToContent()
             Dim elemName As String = ""
@@ -217,6 +218,7 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.versioneAggiornata)
             End If
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
         End Try
     End Sub
