@@ -12,8 +12,8 @@
 '   --addr N       the module's Modbus address (default 1)
 '   --set R=V      register R starts with value V (repeatable): readings 2-9, overflow bits in 1,
 '                  the configuration blocks from 11, register 63, firmware release in 61, ...
-'   --mute R       a write to register R gets no answer and changes nothing, as when the module
-'                  drops off the line just before that write
+'   --mute R       a write that starts at register R gets no answer and changes nothing, as when
+'                  the module drops off the line just before that write
 ' It stops when its standard input ends (Ctrl-D, or the pipe of the program that started it), so
 ' run it in the foreground of a terminal, or with a pipe held open.
 Imports System.IO.Ports
