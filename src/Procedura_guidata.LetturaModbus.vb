@@ -1,6 +1,5 @@
 Imports System.Threading
 Imports System.IO.Ports
-Imports EasyZ8AI.Utility
 Imports System.Math
 
 Partial Public Class Procedura_guidata

@@ -1,7 +1,5 @@
 Imports System.IO.Ports
 
-Imports EasyZ8AI.Strumento.Canali
-Imports EasyZ8AI.Costanti
 Imports Controlli
 Imports System.Threading
 
