@@ -149,7 +149,7 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
     'torno indietro
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         ' All search timers are stopped, so none keeps ticking once the home page is shown.
         Timer4.Stop()
         Timer3.Stop()  'ricerca automatica
@@ -262,7 +262,7 @@ Partial Public Class Procedura_guidata
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Timer2_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Timer2_action()
     End Sub
 
@@ -284,7 +284,7 @@ Partial Public Class Procedura_guidata
         cambiaLingua(True)
     End Sub
 
-    Private Sub ControllaAggiornamentoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllaAggiornamentoToolStripMenuItem.Click
+    Private Sub ControllaAggiornamentoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ControllaAggiornamentoToolStripMenuItem.Click
         checkVersione()
     End Sub
 
@@ -511,15 +511,15 @@ Partial Public Class Procedura_guidata
         End If
     End Function
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbUnitaMisuraIn2.TextChanged
+    Private Sub tbUnitaMisuraIn2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbUnitaMisuraIn2.TextChanged
 
     End Sub
 
-    Private Sub DratefenGroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBoxIngresso2.Enter
+    Private Sub GroupBoxIngresso2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBoxIngresso2.Enter
 
     End Sub
 
-    Private Sub DratefenGroupBox6_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBoxIngresso3.Enter
+    Private Sub GroupBoxIngresso3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBoxIngresso3.Enter
 
     End Sub
 
@@ -563,7 +563,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub ComboBoxIN2Type_SelectedIndexChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxIN2Type.SelectedIndexChanged
+    Private Sub ComboBoxIN2Type_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxIN2Type.SelectedIndexChanged
         ' Same presets and order as input 1. The eight type handlers have to stay in step when
         ' the limits change.
         Me.nudInizioScala2.Value = 0
@@ -585,7 +585,7 @@ Partial Public Class Procedura_guidata
         AggiornamentoConf()
     End Sub
 
-    Private Sub ComboBoxIN3Type_SelectedIndexChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxIN3Type.SelectedIndexChanged
+    Private Sub ComboBoxIN3Type_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxIN3Type.SelectedIndexChanged
         Me.nudInizioScala3.Value = 0
         Me.nudFineScala3.Value = 0
         ImpostaLimitiInizioFineScala()
@@ -605,7 +605,7 @@ Partial Public Class Procedura_guidata
         AggiornamentoConf()
     End Sub
 
-    Private Sub ComboBoxIN4Type_SelectedIndexChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxIN4Type.SelectedIndexChanged
+    Private Sub ComboBoxIN4Type_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxIN4Type.SelectedIndexChanged
         Me.nudInizioScala4.Value = 0
         Me.nudFineScala4.Value = 0
         ImpostaLimitiInizioFineScala()

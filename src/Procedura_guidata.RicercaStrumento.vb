@@ -397,10 +397,6 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Timer2_action()
-    End Sub
-
 #Region "check Connected con modbus"
 
     ''' <summary>

@@ -216,24 +216,24 @@ Partial Public Class Procedura_guidata
                 ' The chosen baud index is stored before the attempt, so it records the user's
                 ' last choice whether or not the connection succeeds.
                 lastBaudRateIndex = cmbModbusBaud.SelectedIndex
-                Dim lastBRtring As String = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
+                Dim lastBaudRate As String = CStr(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex))
                 ' The baud item text is parsed up to its first space, so each item must start with
                 ' the number followed by a space. An item with no space makes IndexOf return -1,
                 ' and Substring then throws. The Catch below handles that as a failed connection,
                 ' as it does when no COM port is selected.
-                lastBRtring = lastBRtring.Substring(0, lastBRtring.IndexOf(" "))
+                lastBaudRate = lastBaudRate.Substring(0, lastBaudRate.IndexOf(" "))
                 ' The firmware check runs only after checkConnected succeeds, with the same port,
                 ' baud, parity and address. Parity is passed as the combo's index, so the order of
                 ' the parity items is significant.
-                If checkConnected(CStr(cmbModbusCom.Items(cmbModbusCom.SelectedIndex)), CInt(lastBRtring), cmbModbusParity.SelectedIndex, Convert.ToInt32(numModbusAddr.Value)) Then
-                    If check_fw_rel(CStr(cmbModbusCom.Items(cmbModbusCom.SelectedIndex)), CInt(lastBRtring), cmbModbusParity.SelectedIndex, Convert.ToInt32(numModbusAddr.Value)) Then
+                If checkConnected(CStr(cmbModbusCom.Items(cmbModbusCom.SelectedIndex)), CInt(lastBaudRate), cmbModbusParity.SelectedIndex, Convert.ToInt32(numModbusAddr.Value)) Then
+                    If check_fw_rel(CStr(cmbModbusCom.Items(cmbModbusCom.SelectedIndex)), CInt(lastBaudRate), cmbModbusParity.SelectedIndex, Convert.ToInt32(numModbusAddr.Value)) Then
                         ' Timer2 is stopped only on a successful connection and firmware check. On
                         ' either failure it keeps running.
                         Timer2.Stop()
                         stato = 7
                         btnAvanti.Enabled = False
                         btnIndietro.Enabled = True
-                        visualizzaMsg(My.Resources.ConnessoaZ + " : " + cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) + " Baud : " + lastBRtring + " Parity : " + cmbModbusParity.SelectedItem)
+                        visualizzaMsg(My.Resources.ConnessoaZ + " : " + cmbModbusCom.SelectedItem + " Addr : " + String.Format("{0}", numModbusAddr.Value) + " Baud : " + lastBaudRate + " Parity : " + cmbModbusParity.SelectedItem)
                         showStatoConnesso()
                     Else
                         visualizzaMsg(My.Resources.FwError)
