@@ -89,7 +89,7 @@ Partial Public Class Procedura_guidata
     ''' Baud index used when manual search is opened again. It starts equal to the default index
     ''' 4.
     ''' </summary>
-    Dim lastBaudRateIndex As Integer = 4
+    Dim lastBaudRateIndex As Integer = defaultBaudRateIndex
 
     Public Sub New()
 
@@ -240,8 +240,7 @@ Partial Public Class Procedura_guidata
         Try
             ' Captured before Items.Clear, which resets SelectedIndex to -1.
             Dim i As Integer = Me.cmbModbusCom.SelectedIndex
-            Dim ports() As String
-            ports = mCom.Get_Serial()
+            Dim ports() As String = mCom.Get_Serial()
             ' Sort then Reverse gives descending text order, not numeric order. COM1, COM3,
             ' COM9 and COM10 are listed as COM9, COM3, COM10, COM1.
             Array.Sort(ports)
@@ -301,7 +300,7 @@ Partial Public Class Procedura_guidata
 
         ' Manual search always starts from parity index 0.
         Me.cmbModbusParity.SelectedIndex = 0
-        Me.cmbModbusBaud.SelectedIndex = IIf(defaultBaudRateIndex = lastBaudRateIndex, defaultBaudRateIndex, lastBaudRateIndex)
+        Me.cmbModbusBaud.SelectedIndex = lastBaudRateIndex
         ' Fills the port list at once instead of waiting for the first Timer2 tick.
         Timer2_action()
         Timer2.Start()
@@ -494,9 +493,9 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Function Int32_To_UnsignedShort(ByVal val As Int32) As Integer
         If (val < 0) Then
-            Return CInt(65536 + val)
+            Return 65536 + val
         Else
-            Return CInt(val)
+            Return val
         End If
     End Function
     ''' <summary>
@@ -505,9 +504,9 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Function getint(ByVal val As Integer) As Integer
         If (val And 32768) Then
-            Return CInt(val - 65536)
+            Return val - 65536
         Else
-            Return CInt(val)
+            Return val
         End If
     End Function
 

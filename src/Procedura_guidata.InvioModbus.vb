@@ -135,11 +135,7 @@ Partial Public Class Procedura_guidata
             ' address being written.
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
-            Dim reply(), writeData() As Int32
-            Dim data() As Byte
-            reply = New Int32() {}
-            data = New Byte() {}
-            writeData = New Int32(2) {}
+            Dim writeData() As Int32 = New Int32(2) {}
 
             'Configurazione Ingresso Modbus, Velocita' e Parita'
             Dim newModbusAddr As Integer   'rappresenta l'indirizzo di rete modbus da impostare nel dispositivo
@@ -377,7 +373,6 @@ Partial Public Class Procedura_guidata
             End If
 
 
-            writeData(0) = Int32_To_UnsignedShort(CInt(nudFineScala1.Value))
             pBar1.Value = 90
             ' Sent only after all eight zone blocks and the address block have returned a reply.
             If mRtu.Write_Single_Register(1, 256).Length = 0 Then

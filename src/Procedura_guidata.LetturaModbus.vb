@@ -36,13 +36,12 @@ Partial Public Class Procedura_guidata
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 300
 
-            Dim reg As Int32() = New Int32() {}
+            Dim reg As Int32()
 
             'indirizzo+baud
             pBar2.Value = 10
             ' This overrides the 300 set above and stays in force for every read in this method.
             mRtu.Timeout = 600
-            reg = New Int32(2) {}
             reg = mRtu.Read_Holding_Registers(11, 2)
             ' An empty array means the read failed; report it and stop before any control is
             ' touched for this block.
@@ -72,7 +71,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 1
             pBar2.Value = 30
-            reg = New Int32(6) {}
             ' Each input has a block of six registers starting at 13, with a stride of 6: 13, 19,
             ' 25 ... 55. The sixth word (reg(5)) is the config word that Timer4 reads alone at 18,
             ' 24 ... 60.
@@ -112,7 +110,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingresso 2
             pBar2.Value = 30
-            reg = New Int32(6) {}
             reg = mRtu.Read_Holding_Registers(19, 6)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -144,7 +141,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingresso 3
             pBar2.Value = 40
-            reg = New Int32(6) {}
             reg = mRtu.Read_Holding_Registers(25, 6)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -175,7 +171,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingresso 4
             pBar2.Value = 50
-            reg = New Int32(6) {}
             reg = mRtu.Read_Holding_Registers(31, 6)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -206,7 +201,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingresso 5
             pBar2.Value = 60
-            reg = New Int32(6) {}
             reg = mRtu.Read_Holding_Registers(37, 6)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -237,7 +231,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingresso 6
             pBar2.Value = 70
-            reg = New Int32(6) {}
             reg = mRtu.Read_Holding_Registers(43, 6)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -268,7 +261,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 7
             pBar2.Value = 80
-            reg = New Int32(6) {}
             reg = mRtu.Read_Holding_Registers(49, 6)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -299,7 +291,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingresso 8
             pBar2.Value = 90
-            reg = New Int32(6) {}
             reg = mRtu.Read_Holding_Registers(55, 6)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -328,7 +319,6 @@ Partial Public Class Procedura_guidata
             nudInizioScalaIngresso8.Value = getint(reg(2))
             nudFineScalaIngresso8.Value = getint(reg(3))
 
-            reg = New Int32(1) {}
             reg = mRtu.Read_Holding_Registers(&H3F, 1)
             If reg.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -431,25 +421,23 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.CambioParModbus)
                 txtStato.Text = My.Resources.StNonConnesso
                 stato = 1
-                txtStato.Text = My.Resources.StNonConnesso
                 btnAvanti.Enabled = False
                 btnIndietro.Enabled = False
                 nuovaTab()
                 Return
             End If
 
-            Dim reg As Int32() = New Int32() {}
+            Dim reg As Int32()
 
             'stato comando
             pBarReading.Value = 0
             Dim s As String
 
             'assorbimento scalato
-            Dim regMisura As Int32() = New Int32(8) {}
             ' The eight scaled readings come from registers 2 to 9, one per input. There is no
             ' length check: a failed read throws at the first index, and the Catch ends the tick
             ' with the port closed.
-            regMisura = mRtu.Read_Holding_Registers(2, 8)
+            Dim regMisura As Int32() = mRtu.Read_Holding_Registers(2, 8)
             regMisura(0) = getint(regMisura(0))
             regMisura(1) = getint(regMisura(1))
             regMisura(2) = getint(regMisura(2))
@@ -460,7 +448,6 @@ Partial Public Class Procedura_guidata
             regMisura(7) = getint(regMisura(7))
 
             'leggo ingrsso 1
-            reg = New Int32(0) {}
             ' Register 18 is input 1's config word, the same word receiveModbus reads as reg(5) of
             ' the block at 13.
             reg = mRtu.Read_Holding_Registers(18, 1)
@@ -488,7 +475,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 2
             pBarReading.Value = 10
-            reg = New Int32(0) {}
             reg = mRtu.Read_Holding_Registers(24, 1)
             s = regMisura(1)
             If reg(0) And &H80 Then
@@ -510,7 +496,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 3
             pBarReading.Value = 20
-            reg = New Int32(0) {}
             reg = mRtu.Read_Holding_Registers(30, 1)
             s = regMisura(2)
             If reg(0) And &H80 Then
@@ -532,7 +517,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 4
             pBarReading.Value = 30
-            reg = New Int32(0) {}
             reg = mRtu.Read_Holding_Registers(36, 1)
             s = regMisura(3)
             If reg(0) And &H80 Then
@@ -554,7 +538,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 5
             pBarReading.Value = 40
-            reg = New Int32(0) {}
             reg = mRtu.Read_Holding_Registers(42, 1)
             s = regMisura(4)
             If reg(0) And &H80 Then
@@ -576,7 +559,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 6
             pBarReading.Value = 50
-            reg = New Int32(0) {}
             reg = mRtu.Read_Holding_Registers(48, 1)
             s = regMisura(5)
             If reg(0) And &H80 Then
@@ -598,7 +580,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 7
             pBarReading.Value = 60
-            reg = New Int32(0) {}
             reg = mRtu.Read_Holding_Registers(54, 1)
             s = regMisura(6)
             If reg(0) And &H80 Then
@@ -620,7 +601,6 @@ Partial Public Class Procedura_guidata
 
             'leggo ingrsso 8
             pBarReading.Value = 70
-            reg = New Int32(0) {}
             reg = mRtu.Read_Holding_Registers(60, 1)
             s = regMisura(7)
             If reg(0) And &H80 Then
@@ -642,7 +622,6 @@ Partial Public Class Procedura_guidata
 
             'stato errore overflow ingresso
             pBarReading.Value = 80
-            reg = New Int32(0) {}
             ' Register 1 is a bitmask of overflow flags, with bit n-1 for input n. For example,
             ' 0x05 lights LEDs 1 and 3 and turns the other six off.
             reg = mRtu.Read_Holding_Registers(1, 1)

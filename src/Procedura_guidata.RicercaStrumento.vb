@@ -313,8 +313,7 @@ Partial Public Class Procedura_guidata
     ''' <remarks></remarks>
     Private Function ricercaOffline() As Boolean
         ' The list is sorted in descending text order, the same way as in the automatic scan.
-        Dim coms() As String = New String() {}
-        coms = mCom.Get_Serial()
+        Dim coms() As String = mCom.Get_Serial()
         Array.Sort(coms)
         Array.Reverse(coms)
 
@@ -433,8 +432,7 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 300
             mRtu.Address = addr
 
-            Dim inval() As Integer = New Integer() {}
-            inval = mRtu.Read_Holding_Registers(0, 1)
+            Dim inval() As Integer = mRtu.Read_Holding_Registers(0, 1)
 
             ' Register 0 carries the model in its upper byte. A value of 3584 (0x0E00) divided by
             ' 256 gives 14. On success the port is left open; any other reply, or an exception,
@@ -489,15 +487,13 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 800
             mRtu.Address = addr
 
-            Dim inval() As Integer = New Integer() {}
-
             'metto firmware release
-            inval = mRtu.Read_Holding_Registers(61, 1)
+            Dim inval() As Integer = mRtu.Read_Holding_Registers(61, 1)
 
             If inval.Length = 1 Then
                 ' fw is stored before the threshold test, so the status text shows the release
                 ' even when it is refused.
-                fw = CType(inval(0), Integer)
+                fw = inval(0)
                 ' Releases up to 751 are refused and 752 or higher are accepted. The port is
                 ' closed either way, so the caller must reopen it before further traffic.
                 If inval(0) <= 751 Then
